@@ -8,6 +8,7 @@ Namespace My.Resources
     '''  A strongly-typed resource class, for looking up localized strings, etc.
     '''</summary>
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
     Friend Module Resources
 
         Private resourceMan As Global.System.Resources.ResourceManager
